@@ -55,8 +55,6 @@ Partial Class AboutBox1
         'AboutBox1
         '
         Me.AcceptButton = Me.OKButton
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(10.0!, 24.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.OKButton
         Me.ClientSize = New System.Drawing.Size(302, 136)
         Me.Controls.Add(Me.LabelProductName)

@@ -60,11 +60,8 @@ Partial Class FormConfirm
         '
         'FormConfirm
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(10.0!, 24.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.BtnNo
         Me.ClientSize = New System.Drawing.Size(302, 143)
-        Me.ControlBox = False
         Me.Controls.Add(Me.lblMsg)
         Me.Controls.Add(Me.BtnYes)
         Me.Controls.Add(Me.BtnNo)
