@@ -510,6 +510,12 @@ Public Class FormStage
                 TensPlaceG.Visible = False
                 OnesPlaceG.Visible = False
                 LblLine4.Visible = False
+                F0.Visible = False
+                F1.Visible = False
+                F2.Visible = False
+                G0.Visible = False
+                G1.Visible = False
+                G2.Visible = False
 
                 ' 履歴
                 LblProgress.Location = New Point(Remainder.Location.X + LabelLength + 50, OnesPlaceAns.Location.Y - LblProgress.Height)

@@ -60,8 +60,8 @@ Public Class StagePlayTests
             Sub(s)
                 text = s.Text
                 hundreds = s.HundredsPlaceA.Visible
-                rowF = s.OnesPlaceF.Visible
-                rowG = s.OnesPlaceG.Visible
+                rowF = s.OnesPlaceF.Visible OrElse s.F0.Visible
+                rowG = s.OnesPlaceG.Visible OrElse s.G2.Visible
                 mainHidden = Not Main().Visible
             End Sub)
 
