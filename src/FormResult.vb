@@ -71,7 +71,12 @@ Public Class FormResult
             lblResults(CInt(pr) - 1).Text = String.Format("{0,4}", percent.ToString) & " 点(" & OKCount(i).ToString & "/" & totalCount(i).ToString & ")"
         Next
 
-        Dim problems = {Label1, Label2, Label3, Label4, Label5, Label6, Label7, Label8, Label9, Label10, lblResult11, Label12, Label13, Label14, Label15}
+        Dim problems = {Label1, Label2, Label3, Label4, Label5, Label6, Label7, Label8, Label9, Label10, Label11, Label12, Label13, Label14, Label15}
+        ' Under Mono the font that stands in for メイリオ scales these labels a pixel short of one
+        ' line of text, and a label too short for its line draws nothing.
+        For Each lbl In problems
+            lbl.Height = Math.Max(lbl.Height, lbl.PreferredHeight)
+        Next
     End Sub
 
     Private Sub fResult_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint

@@ -16,6 +16,7 @@ Public Class ResultTests
         Dim labels As New List(Of String)
         Dim bars As New List(Of Integer)
         Dim fill, back As Color
+        Dim stageNameInk As Integer
         WhenShown(Of FormResult)(
             Sub(r)
                 For Each i In {1, 2, 3, 4}
@@ -27,6 +28,14 @@ Public Class ResultTests
                     fill = bmp.GetPixel(r.CPB1.Width * 85 \ 100, 10)
                     back = bmp.GetPixel(r.CPB1.Width * 95 \ 100, 10)
                 End Using
+                Using bmp As New Bitmap(r.Label11.Width, r.Label11.Height)
+                    r.Label11.DrawToBitmap(bmp, New Rectangle(0, 0, bmp.Width, bmp.Height))
+                    For x As Integer = 0 To bmp.Width - 1
+                        For y As Integer = 0 To bmp.Height - 1
+                            If bmp.GetPixel(x, y).GetBrightness() < 0.4 Then stageNameInk += 1
+                        Next
+                    Next
+                End Using
                 r.Close()
             End Sub)
         f.今までの成績RTSMI.PerformClick()
@@ -35,6 +44,7 @@ Public Class ResultTests
         Assert.That(bars, [Is].EqualTo({90, 0, 40, 66}))
         Assert.That(fill.ToArgb(), [Is].Not.EqualTo(back.ToArgb()))
         Assert.That(back.ToArgb(), [Is].EqualTo(SystemColors.Window.ToArgb()))
+        Assert.That(stageNameInk, [Is].GreaterThan(0), "the stage names are drawn")
     End Sub
 
     <Test>
