@@ -16,10 +16,6 @@ Public Class ClearResultsTests
         Return f
     End Function
 
-    Private Function Marks(f As FormMain) As String()
-        Return Field(Of Label())(f, "LblChallengeCount").Select(Function(l) l.Text).ToArray()
-    End Function
-
     <Test>
     Public Sub YesDeletesTheResultsAndZeroesEveryStage()
         Dim f As FormMain = ClearAnswering(True)

@@ -70,6 +70,11 @@ Public Module Helpers
         Return CType(o.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(o), T)
     End Function
 
+    ''' <summary>The try marks that the main window shows under each stage.</summary>
+    Public Function Marks(f As FormMain) As String()
+        Return Field(Of Label())(f, "LblChallengeCount").Select(Function(l) l.Text).ToArray()
+    End Function
+
     Public Sub CloseAll()
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             f.Dispose()

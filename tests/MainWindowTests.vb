@@ -7,10 +7,6 @@ Public Class MainWindowTests
         CloseAll()
     End Sub
 
-    Private Function Marks(f As FormMain) As String()
-        Return Field(Of Label())(f, "LblChallengeCount").Select(Function(l) l.Text).ToArray()
-    End Function
-
     <Test>
     Public Sub ListsTheStagesAndShowsTheTriesAsMarks()
         WritePart("ChallengeTimes.txt", "1,7", "2,23", "3,0", "4,20", "5,5")

@@ -176,7 +176,7 @@ Public Class StagePlayTests
         Assert.That(ReadPart("ChallengeTimes.txt"), Has.Length.EqualTo(15))
         Assert.That(Application.OpenForms.OfType(Of FormStage)(), [Is].Empty)
         Assert.That(f.Visible, [Is].True)
-        Assert.That(Field(Of Label())(f, "LblChallengeCount")(5).Text, [Is].EqualTo("●●●●● "))
+        Assert.That(Marks(f)(5), [Is].EqualTo("●●●●● "))
     End Sub
 
 End Class
