@@ -587,7 +587,7 @@ Public Class FormStage
                         Case "…" ' あまり
                             SelectedLabel.Text = TenKey.Text
                         Case "×" ' バックスペース
-                            SelectedLabel.Text = " "
+                            SelectedLabel.Text = ""
                     End Select
                 End If
             End If
@@ -668,9 +668,9 @@ Public Class FormStage
         Dim PlayBad As New SoundPlayer(Application.StartupPath & "\Parts\bad.wav")
         Dim myAns As String = ""
         ' Cells are joined in reading order. For example, "" & "1" & "4" & "…" & "2" gives "14…2",
-        ' which must match the Answer entry character for character. Empty cells add nothing, but
-        ' the × key leaves a space, and that space does count. For stages 13 to 15 the hundreds
-        ' cell must stay empty, because the quotient has two digits.
+        ' which must match the Answer entry character for character. Empty cells add nothing, and
+        ' the × key empties a cell. For stages 13 to 15 the hundreds cell must stay empty, because
+        ' the quotient has two digits.
         myAns = HundredsPlaceAns.Text & TensPlaceAns.Text & OnesPlaceAns.Text & Amari.Text & Remainder.Text
         Dim Ans2 As String = Answer(QNmbr - 1)
         ' For example, "15…0" becomes "15", which matches the quotient-only entry that SetQuestion

@@ -140,6 +140,29 @@ Public Class StagePlayTests
     End Sub
 
     <Test>
+    Public Sub ACellErasedWithTheCrossKeyAddsNothingToTheAnswer()
+        Dim line As String = Nothing
+        PlayStage(14,
+            Sub(s)
+                s.BtnQuestion.PerformClick()
+                WhenShown(Of FormSoftwareKey)(Sub(k) k.Btn1.PerformClick())
+                LeftClick(s.HundredsPlaceAns)
+                WhenShown(Of FormSoftwareKey)(Sub(k) k.BtnClose.PerformClick())
+                LeftClick(s.HundredsPlaceAns)
+                Dim a As String() = Field(Of List(Of String))(s, "Answer")(0).Split("…"c)
+                s.TensPlaceAns.Text = a(0)(0)
+                s.OnesPlaceAns.Text = a(0)(1)
+                If a(1) <> "0" Then
+                    s.Amari.Text = "…"
+                    s.Remainder.Text = a(1)
+                End If
+                s.BtnJudge.PerformClick()
+                line = History(s)(0)
+            End Sub)
+        Assert.That(line, Does.EndWith("  ○"))
+    End Sub
+
+    <Test>
     Public Sub AFinishedRoundIsScoredSavedAndOffersAnother()
         WritePart("ChallengeTimes.txt", Enumerable.Range(1, 15).Select(Function(i) i & If(i = 6, ",3", ",0")).ToArray())
         Dim messages As New List(Of String)
