@@ -3,7 +3,7 @@ Public Class FormTryOrNot
     'はい、ステージ選択へ
 
     Private Sub BtnYes_Click(sender As Object, e As EventArgs) Handles BtnYes.Click
-        Owner.Name = FormStage.ToString
+        Owner.Name = FormStage.Name
 
         If Owner Is FormStage Then FormStage.SelectStage()
 

@@ -320,10 +320,11 @@ Public Class LabelEx
                 If _CustomBorderColor <> Drawing.Color.FromArgb(CType(171, Integer), CType(173, Integer),
                     CType(179, Integer)) Then
                     'Penオブジェクトの作成
-                    Dim p As New Pen(_CustomBorderColor)
-                    'オブジェクトを描く
-                    g.DrawRectangle(p, 0, 0,
-                        Me.Width - 1, Me.Height - 1)
+                    Using p As New Pen(_CustomBorderColor)
+                        'オブジェクトを描く
+                        g.DrawRectangle(p, 0, 0,
+                            Me.Width - 1, Me.Height - 1)
+                    End Using
                 Else
                     'デフォルトの色で描く
                     ControlPaint.DrawVisualStyleBorder(g,
