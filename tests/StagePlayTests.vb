@@ -25,9 +25,10 @@ Public Class StagePlayTests
         Return f
     End Function
 
-    ''' <summary>Writes an answer into the work cells, right or wrong, and judges it.</summary>
-    Private Sub AnswerAndJudge(s As FormStage, right As Boolean)
+    ''' <summary>Writes an answer into the work cells, right or wrong, and judges it; first runs first, if given, on the problem just set.</summary>
+    Private Sub AnswerAndJudge(s As FormStage, right As Boolean, Optional first As Action = Nothing)
         s.BtnQuestion.PerformClick()
+        If first IsNot Nothing Then first()
         Dim qn As Integer = Field(Of Integer)(s, "QNmbr")
         Dim parts As String() = Field(Of List(Of String))(s, "Answer")(qn - 1).Split("…"c)
         Dim quotient As String = parts(0).PadLeft(3)
@@ -144,19 +145,14 @@ Public Class StagePlayTests
         Dim line As String = Nothing
         PlayStage(14,
             Sub(s)
-                s.BtnQuestion.PerformClick()
-                WhenShown(Of FormSoftwareKey)(Sub(k) k.Btn1.PerformClick())
-                LeftClick(s.HundredsPlaceAns)
-                WhenShown(Of FormSoftwareKey)(Sub(k) k.BtnClose.PerformClick())
-                LeftClick(s.HundredsPlaceAns)
-                Dim a As String() = Field(Of List(Of String))(s, "Answer")(0).Split("…"c)
-                s.TensPlaceAns.Text = a(0)(0)
-                s.OnesPlaceAns.Text = a(0)(1)
-                If a(1) <> "0" Then
-                    s.Amari.Text = "…"
-                    s.Remainder.Text = a(1)
-                End If
-                s.BtnJudge.PerformClick()
+                ' The quotient has two digits, so the hundreds cell must end up empty.
+                AnswerAndJudge(s, True,
+                    Sub()
+                        WhenShown(Of FormSoftwareKey)(Sub(k) k.Btn1.PerformClick())
+                        LeftClick(s.HundredsPlaceAns)
+                        WhenShown(Of FormSoftwareKey)(Sub(k) k.BtnClose.PerformClick())
+                        LeftClick(s.HundredsPlaceAns)
+                    End Sub)
                 line = History(s)(0)
             End Sub)
         Assert.That(line, Does.EndWith("  ○"))
