@@ -25,8 +25,8 @@ Public Class GetQues1
     End Function
 
     ''' <summary>
-    ''' Ichi supplies the tens digit and Ueae the ones digit. Ichi &gt; Shita makes the quotient two
-    ''' digits, Ichi Mod Shita &lt;&gt; 0 carries a remainder into the ones step, and the final Mod
+    ''' Jyuu supplies the tens digit and Ichi the ones digit. Jyuu &gt; Shita makes the quotient two
+    ''' digits, Jyuu Mod Shita &lt;&gt; 0 carries a remainder into the ones step, and the final Mod
     ''' test keeps the answer's remainder at 0.
     ''' </summary>
     Private Sub GetQues()
@@ -35,21 +35,21 @@ Public Class GetQues1
 
         ' 条件：2桁のわられる数すべてに対して。
 
-        For Ichi As Integer = 1 To 9
-            For Ueae As Integer = 0 To 9
+        For Jyuu As Integer = 1 To 9
+            For Ichi As Integer = 0 To 9
                 For Shita As Integer = 2 To 9
 
                     ' 条件：筆算立ちません。
 
-                    If (Ichi > Shita) AndAlso ((Ichi Mod Shita) <> 0) AndAlso (((10 * Ichi) + Ueae) Mod Shita = 0) Then
+                    If (Jyuu > Shita) AndAlso ((Jyuu Mod Shita) <> 0) AndAlso (((10 * Jyuu) + Ichi) Mod Shita = 0) Then
 
                         ' とりあえず条件に合ったの全部集めます。
 
-                        DmyList.Add(Ichi.ToString & Ueae.ToString & "÷" & Shita.ToString)
+                        DmyList.Add(Jyuu.ToString & Ichi.ToString & "÷" & Shita.ToString)
                     End If
                 Next Shita
-            Next Ueae
-        Next Ichi
+            Next Ichi
+        Next Jyuu
 
         ' 集めたのからランダムでえらんで問題終了へ
 
@@ -82,12 +82,12 @@ Public Class GetQues1
             Dim NumFromStr1 As Integer = EachNum(0)
             Dim NumFromStr2 As Integer = EachNum(1)
             ' For "75÷5" these give 15 and 0, stored as "15…0".
-            Dim Shousuuten As Integer = NumFromStr1 \ NumFromStr2
+            Dim Shou As Integer = NumFromStr1 \ NumFromStr2
             Dim Amari As Integer = NumFromStr1 Mod NumFromStr2
 
             ' 計算します
 
-            Answer.Add(Shousuuten.ToString & "…" & Amari.ToString)
+            Answer.Add(Shou.ToString & "…" & Amari.ToString)
 
             ' Removing the pick keeps the same problem from appearing twice in one round.
             DmyList.RemoveAt(DmyNum) ' 決まったの削除
@@ -125,8 +125,8 @@ Public Class GetQues10
     End Function
 
     ''' <summary>
-    ''' Ichi supplies the hundreds digit, Jyuu the tens and Hyaku the ones. Because the first two
-    ''' digits divide exactly, the final remainder is Hyaku Mod hayaku.
+    ''' Hyaku supplies the hundreds digit, Jyuu the tens and Ichi the ones. Because the first two
+    ''' digits divide exactly, the final remainder is Ichi Mod Shita.
     ''' </summary>
     Private Sub GetQues()
 
@@ -134,24 +134,24 @@ Public Class GetQues10
 
         ' 条件：3桁のわる数すべてに対して。
 
-        For Ichi As Integer = 1 To 9
+        For Hyaku As Integer = 1 To 9
             For Jyuu As Integer = 0 To 9
-                For Hyaku As Integer = 0 To 9
-                    For hayaku As Integer = 2 To 9
+                For Ichi As Integer = 0 To 9
+                    For Shita As Integer = 2 To 9
 
                         ' 条件：一度目の筆算たちません。
 
-                        If (Ichi > hayaku) AndAlso (Ichi Mod hayaku <> 0) AndAlso (((10 * Ichi) + Jyuu) Mod hayaku = 0) AndAlso (Hyaku Mod hayaku <> 0) Then
+                        If (Hyaku > Shita) AndAlso (Hyaku Mod Shita <> 0) AndAlso (((10 * Hyaku) + Jyuu) Mod Shita = 0) AndAlso (Ichi Mod Shita <> 0) Then
 
                             ' とりあえず条件に合ったの全部集めます。
 
-                            DmyList.Add(Ichi.ToString & Jyuu.ToString & Hyaku.ToString & "÷" & hayaku.ToString)
+                            DmyList.Add(Hyaku.ToString & Jyuu.ToString & Ichi.ToString & "÷" & Shita.ToString)
                         End If
 
-                    Next hayaku
-                Next Hyaku
+                    Next Shita
+                Next Ichi
             Next Jyuu
-        Next Ichi
+        Next Hyaku
 
         ' 集めたのからランダムでえらんで問題終了へ
 
@@ -160,27 +160,27 @@ Public Class GetQues10
 
         ' 条件：2桁のわる数すべてに対して。 最初の筆算商は一桁
 
-        For Ichi As Integer = 1 To 9
-            ' Second pool: Hyaku Mod hayaku = 0 makes the division exact, and Hyaku may be 0, as
+        For Hyaku As Integer = 1 To 9
+            ' Second pool: Ichi Mod Shita = 0 makes the division exact, and Ichi may be 0, as
             ' in 750÷5 giving 150…0. DmyList is empty again here because GetQuestionAndAnswer
             ' cleared it.
             For Jyuu As Integer = 0 To 9
-                For Hyaku As Integer = 0 To 9
-                    For hayaku As Integer = 2 To 9
+                For Ichi As Integer = 0 To 9
+                    For Shita As Integer = 2 To 9
 
                         ' 条件：一度目の筆算たちません。
 
-                        If (Ichi > hayaku) AndAlso (Ichi Mod hayaku <> 0) AndAlso (((10 * Ichi) + Jyuu) Mod hayaku = 0) AndAlso (Hyaku Mod hayaku = 0) Then
+                        If (Hyaku > Shita) AndAlso (Hyaku Mod Shita <> 0) AndAlso (((10 * Hyaku) + Jyuu) Mod Shita = 0) AndAlso (Ichi Mod Shita = 0) Then
 
                             ' とりあえず条件に合ったの全部集めます。
 
-                            DmyList.Add(Ichi.ToString & Jyuu.ToString & Hyaku.ToString & "÷" & hayaku.ToString)
+                            DmyList.Add(Hyaku.ToString & Jyuu.ToString & Ichi.ToString & "÷" & Shita.ToString)
                         End If
 
-                    Next hayaku
-                Next Hyaku
+                    Next Shita
+                Next Ichi
             Next Jyuu
-        Next Ichi
+        Next Hyaku
 
         ' 集めたのからランダムでえらんで問題終了へ
 
@@ -211,12 +211,12 @@ Public Class GetQues10
 
             Dim NumFromStr1 As Integer = EachNum(0)
             Dim NumFromStr2 As Integer = EachNum(1)
-            Dim Shousuuten As Integer = NumFromStr1 \ NumFromStr2
+            Dim Shou As Integer = NumFromStr1 \ NumFromStr2
             Dim Amari As Integer = NumFromStr1 Mod NumFromStr2
 
             ' 計算します
 
-            Answer.Add(Shousuuten.ToString & "…" & Amari.ToString)
+            Answer.Add(Shou.ToString & "…" & Amari.ToString)
 
             DmyList.RemoveAt(DmyNum) ' 決まったの削除
 
@@ -251,7 +251,7 @@ Public Class GetQues15
     End Function
 
     ''' <summary>
-    ''' In the first pool, Hyaku &lt; hayaku with a nonzero Mod limits Hyaku to 1 through hayaku -
+    ''' In the first pool, Ichi &lt; Shita with a nonzero Mod limits Ichi to 1 through Shita -
     ''' 1, and that value is also the remainder.
     ''' </summary>
     Private Sub GetQues()
@@ -260,24 +260,24 @@ Public Class GetQues15
 
         ' 条件：3桁のわる数すべてに対して。
 
-        For Ichi As Integer = 1 To 9
+        For Hyaku As Integer = 1 To 9
             For Jyuu As Integer = 0 To 9
-                For Hyaku As Integer = 0 To 9
-                    For hayaku As Integer = 2 To 9
+                For Ichi As Integer = 0 To 9
+                    For Shita As Integer = 2 To 9
 
                         ' 条件：一度目の筆算立ちます。
 
-                        If (Ichi < hayaku) AndAlso (((10 * Ichi) + Jyuu) Mod hayaku = 0) AndAlso (Hyaku < hayaku) AndAlso (Hyaku Mod hayaku <> 0) Then
+                        If (Hyaku < Shita) AndAlso (((10 * Hyaku) + Jyuu) Mod Shita = 0) AndAlso (Ichi < Shita) AndAlso (Ichi Mod Shita <> 0) Then
 
                             ' とりあえず条件に合ったの全部集めます。
 
-                            DmyList.Add(Ichi.ToString & Jyuu.ToString & Hyaku.ToString & "÷" & hayaku.ToString)
+                            DmyList.Add(Hyaku.ToString & Jyuu.ToString & Ichi.ToString & "÷" & Shita.ToString)
                         End If
 
-                    Next hayaku
-                Next Hyaku
+                    Next Shita
+                Next Ichi
             Next Jyuu
-        Next Ichi
+        Next Hyaku
 
         ' 集めたのからランダムでえらんで問題終了へ
 
@@ -285,24 +285,24 @@ Public Class GetQues15
 
         ' 条件：2桁のわる数すべてに対して。 最初の筆算商は一桁
 
-        For Ichi As Integer = 1 To 9
+        For Hyaku As Integer = 1 To 9
             For Jyuu As Integer = 0 To 9
-                For Hyaku As Integer = 0 To 9
-                    For hayaku As Integer = 2 To 9
+                For Ichi As Integer = 0 To 9
+                    For Shita As Integer = 2 To 9
 
-                        ' With Hyaku < hayaku, Hyaku Mod hayaku = 0 holds only for Hyaku = 0, so
+                        ' With Ichi < Shita, Ichi Mod Shita = 0 holds only for Ichi = 0, so
                         ' every dividend in this pool ends in 0.
-                        If (Ichi < hayaku) AndAlso (((10 * Ichi) + Jyuu) Mod hayaku = 0) AndAlso (Hyaku < hayaku) AndAlso (Hyaku Mod hayaku = 0) Then
+                        If (Hyaku < Shita) AndAlso (((10 * Hyaku) + Jyuu) Mod Shita = 0) AndAlso (Ichi < Shita) AndAlso (Ichi Mod Shita = 0) Then
 
                             ' とりあえず条件に合ったの全部集めます。
 
-                            DmyList.Add(Ichi.ToString & Jyuu.ToString & Hyaku.ToString & "÷" & hayaku.ToString)
+                            DmyList.Add(Hyaku.ToString & Jyuu.ToString & Ichi.ToString & "÷" & Shita.ToString)
                         End If
 
-                    Next hayaku
-                Next Hyaku
+                    Next Shita
+                Next Ichi
             Next Jyuu
-        Next Ichi
+        Next Hyaku
 
         ' 集めたのからランダムでえらんで問題終了へ
 
@@ -328,12 +328,12 @@ Public Class GetQues15
 
             Dim NumFromStr1 As Integer = EachNum(0)
             Dim NumFromStr2 As Integer = EachNum(1)
-            Dim Shousuuten As Integer = NumFromStr1 \ NumFromStr2
+            Dim Shou As Integer = NumFromStr1 \ NumFromStr2
             Dim Amari As Integer = NumFromStr1 Mod NumFromStr2
 
             ' 計算します
 
-            Answer.Add(Shousuuten.ToString & "…" & Amari.ToString)
+            Answer.Add(Shou.ToString & "…" & Amari.ToString)
 
             DmyList.RemoveAt(DmyNum) ' 決まったの削除
 
@@ -367,7 +367,7 @@ Public Class GetQues14
     End Function
 
     ''' <summary>
-    ''' Hyaku &gt; hayaku keeps divisor 9 out of both pools, since Hyaku is at most 9.
+    ''' Ichi &gt; Shita keeps divisor 9 out of both pools, since Ichi is at most 9.
     ''' </summary>
     Private Sub GetQues()
 
@@ -375,24 +375,24 @@ Public Class GetQues14
 
         ' 条件：3桁のわる数すべてに対して。
 
-        For Ichi As Integer = 1 To 9
+        For Hyaku As Integer = 1 To 9
             For Jyuu As Integer = 0 To 9
-                For Hyaku As Integer = 0 To 9
-                    For hayaku As Integer = 2 To 9
+                For Ichi As Integer = 0 To 9
+                    For Shita As Integer = 2 To 9
 
                         ' 条件：一度目の筆算たちません。
 
-                        If (Ichi < hayaku) AndAlso (((10 * Ichi) + Jyuu) Mod hayaku = 0) AndAlso (Hyaku > hayaku) AndAlso (Hyaku Mod hayaku <> 0) Then
+                        If (Hyaku < Shita) AndAlso (((10 * Hyaku) + Jyuu) Mod Shita = 0) AndAlso (Ichi > Shita) AndAlso (Ichi Mod Shita <> 0) Then
 
                             ' とりあえず条件に合ったの全部集めます。
 
-                            DmyList.Add(Ichi.ToString & Jyuu.ToString & Hyaku.ToString & "÷" & hayaku.ToString)
+                            DmyList.Add(Hyaku.ToString & Jyuu.ToString & Ichi.ToString & "÷" & Shita.ToString)
                         End If
 
-                    Next hayaku
-                Next Hyaku
+                    Next Shita
+                Next Ichi
             Next Jyuu
-        Next Ichi
+        Next Hyaku
 
         ' 集めたのからランダムでえらんで問題終了へ
 
@@ -401,24 +401,24 @@ Public Class GetQues14
 
         ' 条件：2桁のわる数すべてに対して。 最初の筆算商は一桁
 
-        For Ichi As Integer = 1 To 9
+        For Hyaku As Integer = 1 To 9
             For Jyuu As Integer = 0 To 9
-                For Hyaku As Integer = 0 To 9
-                    For hayaku As Integer = 2 To 9
+                For Ichi As Integer = 0 To 9
+                    For Shita As Integer = 2 To 9
 
-                        ' Hyaku must be at least twice hayaku here, so only divisors 2 to 4
-                        ' qualify. Hyaku equal to hayaku falls in neither pool.
-                        If (Ichi < hayaku) AndAlso (((10 * Ichi) + Jyuu) Mod hayaku = 0) AndAlso (Hyaku > hayaku) AndAlso (Hyaku Mod hayaku = 0) Then
+                        ' Ichi must be at least twice Shita here, so only divisors 2 to 4
+                        ' qualify. Ichi equal to Shita falls in neither pool.
+                        If (Hyaku < Shita) AndAlso (((10 * Hyaku) + Jyuu) Mod Shita = 0) AndAlso (Ichi > Shita) AndAlso (Ichi Mod Shita = 0) Then
 
                             ' とりあえず条件に合ったの全部集めます。
 
-                            DmyList.Add(Ichi.ToString & Jyuu.ToString & Hyaku.ToString & "÷" & hayaku.ToString)
+                            DmyList.Add(Hyaku.ToString & Jyuu.ToString & Ichi.ToString & "÷" & Shita.ToString)
                         End If
 
-                    Next hayaku
-                Next Hyaku
+                    Next Shita
+                Next Ichi
             Next Jyuu
-        Next Ichi
+        Next Hyaku
 
         ' 集めたのからランダムでえらんで問題終了へ
 
@@ -444,12 +444,12 @@ Public Class GetQues14
 
             Dim NumFromStr1 As Integer = EachNum(0)
             Dim NumFromStr2 As Integer = EachNum(1)
-            Dim Shousuuten As Integer = NumFromStr1 \ NumFromStr2
+            Dim Shou As Integer = NumFromStr1 \ NumFromStr2
             Dim Amari As Integer = NumFromStr1 Mod NumFromStr2
 
             ' 計算します
 
-            Answer.Add(Shousuuten.ToString & "…" & Amari.ToString)
+            Answer.Add(Shou.ToString & "…" & Amari.ToString)
 
             DmyList.RemoveAt(DmyNum) ' 決まったの削除
 
@@ -483,7 +483,7 @@ Public Class GetQues13
     End Function
 
     ''' <summary>
-    ''' The expression ((10 * remainder of the first two digits) + Hyaku) Mod hayaku is the
+    ''' The expression ((10 * remainder of the first two digits) + Ichi) Mod Shita is the
     ''' remainder of the whole division. For 253÷7: 25 Mod 7 = 4, then 43 Mod 7 = 1.
     ''' </summary>
     Private Sub GetQues()
@@ -492,24 +492,24 @@ Public Class GetQues13
 
         ' 条件：3桁のわる数すべてに対して。
 
-        For Ichi As Integer = 1 To 9
+        For Hyaku As Integer = 1 To 9
             For Jyuu As Integer = 0 To 9
-                For Hyaku As Integer = 0 To 9
-                    For hayaku As Integer = 2 To 9
+                For Ichi As Integer = 0 To 9
+                    For Shita As Integer = 2 To 9
 
                         ' 条件：一度目の筆算たちません。
 
-                        If (Ichi < hayaku) AndAlso (((10 * Ichi) + Jyuu) Mod hayaku <> 0) AndAlso ((10 * (((10 * Ichi) + Jyuu) Mod hayaku)) + Hyaku) Mod hayaku <> 0 Then
+                        If (Hyaku < Shita) AndAlso (((10 * Hyaku) + Jyuu) Mod Shita <> 0) AndAlso ((10 * (((10 * Hyaku) + Jyuu) Mod Shita)) + Ichi) Mod Shita <> 0 Then
 
                             ' とりあえず条件に合ったの全部集めます。
 
-                            DmyList.Add(Ichi.ToString & Jyuu.ToString & Hyaku.ToString & "÷" & hayaku.ToString)
+                            DmyList.Add(Hyaku.ToString & Jyuu.ToString & Ichi.ToString & "÷" & Shita.ToString)
                         End If
 
-                    Next hayaku
-                Next Hyaku
+                    Next Shita
+                Next Ichi
             Next Jyuu
-        Next Ichi
+        Next Hyaku
 
         ' 集めたのからランダムでえらんで問題終了へ
 
@@ -517,22 +517,22 @@ Public Class GetQues13
 
         ' 条件：2桁のわる数すべてに対して。 最初の筆算商は一桁
 
-        For Ichi As Integer = 1 To 9
+        For Hyaku As Integer = 1 To 9
             For Jyuu As Integer = 0 To 9
-                For Hyaku As Integer = 0 To 9
-                    For hayaku As Integer = 2 To 9
+                For Ichi As Integer = 0 To 9
+                    For Shita As Integer = 2 To 9
 
-                        If (Ichi < hayaku) AndAlso (((10 * Ichi) + Jyuu) Mod hayaku <> 0) AndAlso ((10 * (((10 * Ichi) + Jyuu) Mod hayaku)) + Hyaku) Mod hayaku = 0 Then
+                        If (Hyaku < Shita) AndAlso (((10 * Hyaku) + Jyuu) Mod Shita <> 0) AndAlso ((10 * (((10 * Hyaku) + Jyuu) Mod Shita)) + Ichi) Mod Shita = 0 Then
 
                             ' とりあえず条件に合ったの全部集めます。
 
-                            DmyList.Add(Ichi.ToString & Jyuu.ToString & Hyaku.ToString & "÷" & hayaku.ToString)
+                            DmyList.Add(Hyaku.ToString & Jyuu.ToString & Ichi.ToString & "÷" & Shita.ToString)
                         End If
 
-                    Next hayaku
-                Next Hyaku
+                    Next Shita
+                Next Ichi
             Next Jyuu
-        Next Ichi
+        Next Hyaku
 
 
         ' 集めたのからランダムでえらんで問題終了へ
@@ -559,12 +559,12 @@ Public Class GetQues13
 
             Dim NumFromStr1 As Integer = EachNum(0)
             Dim NumFromStr2 As Integer = EachNum(1)
-            Dim Shousuuten As Integer = NumFromStr1 \ NumFromStr2
+            Dim Shou As Integer = NumFromStr1 \ NumFromStr2
             Dim Amari As Integer = NumFromStr1 Mod NumFromStr2
 
             ' 計算します
 
-            Answer.Add(Shousuuten.ToString & "…" & Amari.ToString)
+            Answer.Add(Shou.ToString & "…" & Amari.ToString)
 
             DmyList.RemoveAt(DmyNum) ' 決まったの削除
 
@@ -598,7 +598,7 @@ Public Class GetQues12
     End Function
 
     ''' <summary>
-    ''' Since Ichi Mod hayaku = 0 and Jyuu &lt; hayaku, the remainder of the first two digits equals
+    ''' Since Hyaku Mod Shita = 0 and Jyuu &lt; Shita, the remainder of the first two digits equals
     ''' Jyuu, so the &lt;&gt; 0 test requires Jyuu to be at least 1.
     ''' </summary>
     Private Sub GetQues()
@@ -607,24 +607,24 @@ Public Class GetQues12
 
         ' 条件：3桁のわる数すべてに対して。
 
-        For Ichi As Integer = 1 To 9
+        For Hyaku As Integer = 1 To 9
             For Jyuu As Integer = 0 To 9
-                For Hyaku As Integer = 0 To 9
-                    For hayaku As Integer = 2 To 9
+                For Ichi As Integer = 0 To 9
+                    For Shita As Integer = 2 To 9
 
                         ' 条件：一度目の筆算たちません。
 
-                        If (Ichi Mod hayaku = 0) AndAlso (Jyuu < hayaku) AndAlso (((10 * Ichi) + Jyuu) Mod hayaku <> 0) AndAlso ((10 * (((10 * Ichi) + Jyuu) Mod hayaku)) + Hyaku) Mod hayaku <> 0 Then
+                        If (Hyaku Mod Shita = 0) AndAlso (Jyuu < Shita) AndAlso (((10 * Hyaku) + Jyuu) Mod Shita <> 0) AndAlso ((10 * (((10 * Hyaku) + Jyuu) Mod Shita)) + Ichi) Mod Shita <> 0 Then
 
                             ' とりあえず条件に合ったの全部集めます。
 
-                            DmyList.Add(Ichi.ToString & Jyuu.ToString & Hyaku.ToString & "÷" & hayaku.ToString)
+                            DmyList.Add(Hyaku.ToString & Jyuu.ToString & Ichi.ToString & "÷" & Shita.ToString)
                         End If
 
-                    Next hayaku
-                Next Hyaku
+                    Next Shita
+                Next Ichi
             Next Jyuu
-        Next Ichi
+        Next Hyaku
 
 
         ' 集めたのからランダムでえらんで問題終了へ
@@ -634,22 +634,22 @@ Public Class GetQues12
 
         ' 条件：2桁のわる数すべてに対して。 最初の筆算商は一桁
 
-        For Ichi As Integer = 1 To 9
+        For Hyaku As Integer = 1 To 9
             For Jyuu As Integer = 0 To 9
-                For Hyaku As Integer = 0 To 9
-                    For hayaku As Integer = 2 To 9
+                For Ichi As Integer = 0 To 9
+                    For Shita As Integer = 2 To 9
 
-                        If (Ichi Mod hayaku = 0) AndAlso (Jyuu < hayaku) AndAlso (((10 * Ichi) + Jyuu) Mod hayaku <> 0) AndAlso ((10 * (((10 * Ichi) + Jyuu) Mod hayaku)) + Hyaku) Mod hayaku = 0 Then
+                        If (Hyaku Mod Shita = 0) AndAlso (Jyuu < Shita) AndAlso (((10 * Hyaku) + Jyuu) Mod Shita <> 0) AndAlso ((10 * (((10 * Hyaku) + Jyuu) Mod Shita)) + Ichi) Mod Shita = 0 Then
 
                             ' とりあえず条件に合ったの全部集めます。
 
-                            DmyList.Add(Ichi.ToString & Jyuu.ToString & Hyaku.ToString & "÷" & hayaku.ToString)
+                            DmyList.Add(Hyaku.ToString & Jyuu.ToString & Ichi.ToString & "÷" & Shita.ToString)
                         End If
 
-                    Next hayaku
-                Next Hyaku
+                    Next Shita
+                Next Ichi
             Next Jyuu
-        Next Ichi
+        Next Hyaku
 
         ' 集めたのからランダムでえらんで問題終了へ
 
@@ -675,12 +675,12 @@ Public Class GetQues12
 
             Dim NumFromStr1 As Integer = EachNum(0)
             Dim NumFromStr2 As Integer = EachNum(1)
-            Dim Shousuuten As Integer = NumFromStr1 \ NumFromStr2
+            Dim Shou As Integer = NumFromStr1 \ NumFromStr2
             Dim Amari As Integer = NumFromStr1 Mod NumFromStr2
 
             ' 計算します
 
-            Answer.Add(Shousuuten.ToString & "…" & Amari.ToString)
+            Answer.Add(Shou.ToString & "…" & Amari.ToString)
 
             DmyList.RemoveAt(DmyNum) ' 決まったの削除
 
@@ -720,24 +720,24 @@ Public Class GetQues11
 
         ' 条件：3桁のわる数すべてに対して。
 
-        For Ichi As Integer = 1 To 9
+        For Hyaku As Integer = 1 To 9
             For Jyuu As Integer = 0 To 9
-                For Hyaku As Integer = 0 To 9
-                    For hayaku As Integer = 2 To 9
+                For Ichi As Integer = 0 To 9
+                    For Shita As Integer = 2 To 9
 
                         ' 条件：一度目の筆算たちません。
 
-                        If (Ichi Mod hayaku = 0) AndAlso (Jyuu Mod hayaku = 0) AndAlso (Hyaku Mod hayaku <> 0) Then
+                        If (Hyaku Mod Shita = 0) AndAlso (Jyuu Mod Shita = 0) AndAlso (Ichi Mod Shita <> 0) Then
 
                             ' とりあえず条件に合ったの全部集めます。
 
-                            DmyList.Add(Ichi.ToString & Jyuu.ToString & Hyaku.ToString & "÷" & hayaku.ToString)
+                            DmyList.Add(Hyaku.ToString & Jyuu.ToString & Ichi.ToString & "÷" & Shita.ToString)
                         End If
 
-                    Next hayaku
-                Next Hyaku
+                    Next Shita
+                Next Ichi
             Next Jyuu
-        Next Ichi
+        Next Hyaku
 
 
         ' 集めたのからランダムでえらんで問題終了へ
@@ -747,22 +747,22 @@ Public Class GetQues11
 
         ' 条件：2桁のわる数すべてに対して。 最初の筆算商は一桁
 
-        For Ichi As Integer = 1 To 9
+        For Hyaku As Integer = 1 To 9
             For Jyuu As Integer = 0 To 9
-                For Hyaku As Integer = 0 To 9
-                    For hayaku As Integer = 2 To 9
+                For Ichi As Integer = 0 To 9
+                    For Shita As Integer = 2 To 9
 
-                        If (Ichi Mod hayaku = 0) AndAlso (Jyuu Mod hayaku = 0) AndAlso (Hyaku Mod hayaku = 0) Then
+                        If (Hyaku Mod Shita = 0) AndAlso (Jyuu Mod Shita = 0) AndAlso (Ichi Mod Shita = 0) Then
 
                             ' とりあえず条件に合ったの全部集めます。
 
-                            DmyList.Add(Ichi.ToString & Jyuu.ToString & Hyaku.ToString & "÷" & hayaku.ToString)
+                            DmyList.Add(Hyaku.ToString & Jyuu.ToString & Ichi.ToString & "÷" & Shita.ToString)
                         End If
 
-                    Next hayaku
-                Next Hyaku
+                    Next Shita
+                Next Ichi
             Next Jyuu
-        Next Ichi
+        Next Hyaku
 
         ' 集めたのからランダムでえらんで問題終了へ
 
@@ -789,12 +789,12 @@ Public Class GetQues11
 
             Dim NumFromStr1 As Integer = EachNum(0)
             Dim NumFromStr2 As Integer = EachNum(1)
-            Dim Shousuuten As Integer = NumFromStr1 \ NumFromStr2
+            Dim Shou As Integer = NumFromStr1 \ NumFromStr2
             Dim Amari As Integer = NumFromStr1 Mod NumFromStr2
 
             ' 計算します
 
-            Answer.Add(Shousuuten.ToString & "…" & Amari.ToString)
+            Answer.Add(Shou.ToString & "…" & Amari.ToString)
 
             DmyList.RemoveAt(DmyNum) ' 決まったの削除
 
@@ -833,21 +833,21 @@ Public Class GetQues2
 
         ' 条件：2桁のわられる数すべてに対して。
 
-        For Ichi As Integer = 1 To 9
-            For Ueae As Integer = 0 To 9
+        For Jyuu As Integer = 1 To 9
+            For Ichi As Integer = 0 To 9
                 For Shita As Integer = 2 To 9
 
                     ' 条件：筆算立ちません。
 
-                    If (Ichi > Shita) AndAlso ((Ichi Mod Shita) <> 0) AndAlso ((((10 * Ichi) + Ueae) Mod Shita) <> 0) Then
+                    If (Jyuu > Shita) AndAlso ((Jyuu Mod Shita) <> 0) AndAlso ((((10 * Jyuu) + Ichi) Mod Shita) <> 0) Then
 
                         ' とりあえず条件に合ったの全部集めます。
 
-                        DmyList.Add(Ichi.ToString & Ueae.ToString & "÷" & Shita.ToString)
+                        DmyList.Add(Jyuu.ToString & Ichi.ToString & "÷" & Shita.ToString)
                     End If
                 Next Shita
-            Next Ueae
-        Next Ichi
+            Next Ichi
+        Next Jyuu
 
         ' 集めたのからランダムでえらんで問題終了へ
 
@@ -873,12 +873,12 @@ Public Class GetQues2
 
             Dim NumFromStr1 As Integer = EachNum(0)
             Dim NumFromStr2 As Integer = EachNum(1)
-            Dim Shousuuten As Integer = NumFromStr1 \ NumFromStr2
+            Dim Shou As Integer = NumFromStr1 \ NumFromStr2
             Dim Amari As Integer = NumFromStr1 Mod NumFromStr2
 
             ' 計算します
 
-            Answer.Add(Shousuuten.ToString & "…" & Amari.ToString)
+            Answer.Add(Shou.ToString & "…" & Amari.ToString)
 
             DmyList.RemoveAt(DmyNum) ' 決まったの削除
 
@@ -892,7 +892,7 @@ End Class
 
 ''' <summary>
 ''' The tens digit divides exactly and the ones digit exceeds the divisor and leaves a remainder,
-''' for example 47÷2 gives 23…1. Ueae &gt; Shita keeps divisor 9 out of the pool.
+''' for example 47÷2 gives 23…1. Ichi &gt; Shita keeps divisor 9 out of the pool.
 ''' </summary>
 Public Class GetQues3
 
@@ -917,21 +917,21 @@ Public Class GetQues3
 
         ' 条件：2桁のわられる数すべてに対して。
 
-        For Ichi As Integer = 1 To 9
-            For Ueae As Integer = 0 To 9
+        For Jyuu As Integer = 1 To 9
+            For Ichi As Integer = 0 To 9
                 For Shita As Integer = 2 To 9
 
                     ' 条件：筆算立ちます。
 
-                    If ((Ichi Mod Shita) = 0) AndAlso (Ueae > Shita) AndAlso ((((10 * Ichi) + Ueae) Mod Shita) <> 0) Then
+                    If ((Jyuu Mod Shita) = 0) AndAlso (Ichi > Shita) AndAlso ((((10 * Jyuu) + Ichi) Mod Shita) <> 0) Then
 
                         ' とりあえず条件に合ったの全部集めます。
 
-                        DmyList.Add(Ichi.ToString & Ueae.ToString & "÷" & Shita.ToString)
+                        DmyList.Add(Jyuu.ToString & Ichi.ToString & "÷" & Shita.ToString)
                     End If
                 Next Shita
-            Next Ueae
-        Next Ichi
+            Next Ichi
+        Next Jyuu
 
         ' 集めたのからランダムでえらんで問題終了へ
 
@@ -957,12 +957,12 @@ Public Class GetQues3
 
             Dim NumFromStr1 As Integer = EachNum(0)
             Dim NumFromStr2 As Integer = EachNum(1)
-            Dim Shousuuten As Integer = NumFromStr1 \ NumFromStr2
+            Dim Shou As Integer = NumFromStr1 \ NumFromStr2
             Dim Amari As Integer = NumFromStr1 Mod NumFromStr2
 
             ' 計算します
 
-            Answer.Add(Shousuuten.ToString & "…" & Amari.ToString)
+            Answer.Add(Shou.ToString & "…" & Amari.ToString)
 
             DmyList.RemoveAt(DmyNum) ' 決まったの削除
 
@@ -975,7 +975,7 @@ Public Class GetQues3
 End Class
 
 ''' <summary>
-''' Both digits divide exactly, for example 84÷4 gives 21…0. Ueae &lt;&gt; 0 keeps dividends ending
+''' Both digits divide exactly, for example 84÷4 gives 21…0. Ichi &lt;&gt; 0 keeps dividends ending
 ''' in 0 out.
 ''' </summary>
 Public Class GetQues4
@@ -1001,21 +1001,21 @@ Public Class GetQues4
 
         ' 条件：2桁のわられる数すべてに対して。
 
-        For Ichi As Integer = 1 To 9
-            For Ueae As Integer = 0 To 9
+        For Jyuu As Integer = 1 To 9
+            For Ichi As Integer = 0 To 9
                 For Shita As Integer = 2 To 9
 
                     ' 条件：筆算立ちます。
 
-                    If ((Ichi Mod Shita) = 0) AndAlso ((Ueae Mod Shita) = 0) AndAlso (Ueae <> 0) Then
+                    If ((Jyuu Mod Shita) = 0) AndAlso ((Ichi Mod Shita) = 0) AndAlso (Ichi <> 0) Then
 
                         ' とりあえず条件に合ったの全部集めます。
 
-                        DmyList.Add(Ichi.ToString & Ueae.ToString & "÷" & Shita.ToString)
+                        DmyList.Add(Jyuu.ToString & Ichi.ToString & "÷" & Shita.ToString)
                     End If
                 Next Shita
-            Next Ueae
-        Next Ichi
+            Next Ichi
+        Next Jyuu
 
         ' 集めたのからランダムでえらんで問題終了へ
 
@@ -1041,12 +1041,12 @@ Public Class GetQues4
 
             Dim NumFromStr1 As Integer = EachNum(0)
             Dim NumFromStr2 As Integer = EachNum(1)
-            Dim Shousuuten As Integer = NumFromStr1 \ NumFromStr2
+            Dim Shou As Integer = NumFromStr1 \ NumFromStr2
             Dim Amari As Integer = NumFromStr1 Mod NumFromStr2
 
             ' 計算します
 
-            Answer.Add(Shousuuten.ToString & "…" & Amari.ToString)
+            Answer.Add(Shou.ToString & "…" & Amari.ToString)
 
             DmyList.RemoveAt(DmyNum) ' 決まったの削除
 
@@ -1086,21 +1086,21 @@ Public Class GetQues5
 
         ' 条件：2桁のわられる数すべてに対して。
 
-        For Ichi As Integer = 1 To 9
-            For Ueae As Integer = 0 To 9
+        For Jyuu As Integer = 1 To 9
+            For Ichi As Integer = 0 To 9
                 For Shita As Integer = 2 To 9
 
                     ' 条件：筆算立ちます。
 
-                    If ((Ichi Mod Shita) = 0) AndAlso (Ueae < Shita) AndAlso (Ueae <> 0) Then
+                    If ((Jyuu Mod Shita) = 0) AndAlso (Ichi < Shita) AndAlso (Ichi <> 0) Then
 
                         ' とりあえず条件に合ったの全部集めます。
 
-                        DmyList.Add(Ichi.ToString & Ueae.ToString & "÷" & Shita.ToString)
+                        DmyList.Add(Jyuu.ToString & Ichi.ToString & "÷" & Shita.ToString)
                     End If
                 Next Shita
-            Next Ueae
-        Next Ichi
+            Next Ichi
+        Next Jyuu
 
         ' 集めたのからランダムでえらんで問題終了へ
 
@@ -1108,23 +1108,23 @@ Public Class GetQues5
 
         ' 条件：一の位が0のもの。
 
-        For Ichi As Integer = 1 To 9
+        For Jyuu As Integer = 1 To 9
             ' DmyList was cleared by the first GetQuestionAndAnswer call, so this pool holds only
             ' dividends ending in 0.
-            For Ueae As Integer = 0 To 9
+            For Ichi As Integer = 0 To 9
                 For Shita As Integer = 2 To 9
 
                     ' 条件：筆算立ちます。
 
-                    If ((Ichi Mod Shita) = 0) AndAlso (Ueae < Shita) AndAlso (Ueae = 0) Then
+                    If ((Jyuu Mod Shita) = 0) AndAlso (Ichi < Shita) AndAlso (Ichi = 0) Then
 
                         ' とりあえず条件に合ったの全部集めます。
 
-                        DmyList.Add(Ichi.ToString & Ueae.ToString & "÷" & Shita.ToString)
+                        DmyList.Add(Jyuu.ToString & Ichi.ToString & "÷" & Shita.ToString)
                     End If
                 Next Shita
-            Next Ueae
-        Next Ichi
+            Next Ichi
+        Next Jyuu
 
         ' 集めたのからランダムでえらんで問題終了へ
 
@@ -1150,12 +1150,12 @@ Public Class GetQues5
 
             Dim NumFromStr1 As Integer = EachNum(0)
             Dim NumFromStr2 As Integer = EachNum(1)
-            Dim Shousuuten As Integer = NumFromStr1 \ NumFromStr2
+            Dim Shou As Integer = NumFromStr1 \ NumFromStr2
             Dim Amari As Integer = NumFromStr1 Mod NumFromStr2
 
             ' 計算します
 
-            Answer.Add(Shousuuten.ToString & "…" & Amari.ToString)
+            Answer.Add(Shou.ToString & "…" & Amari.ToString)
 
             DmyList.RemoveAt(DmyNum) ' 決まったの削除
 
