@@ -1,7 +1,3 @@
-Imports System.Collections.Generic
-Imports System.Drawing
-Imports System.Windows.Forms
-
 ''' <summary>
 ''' Builds five problems once, in the constructor: three that leave a remainder, then two that
 ''' divide exactly, all from one digit pattern.
@@ -286,8 +282,7 @@ Public Class LabelEx
     Private Const WM_PAINT As Integer = &HF
 
     '枠線の色を表す変数
-    Private _CustomBorderColor As Color = Drawing.Color.FromArgb(CType(171, Integer), CType(173, Integer),
-        CType(179, Integer))
+    Private _CustomBorderColor As Color = Color.FromArgb(171, 173, 179)
 
     Public Sub New()
         MyBase.New()
@@ -317,8 +312,7 @@ Public Class LabelEx
             ' field's initial value draws the visual-style border instead.
             Using g As Graphics = Me.CreateGraphics()
                 '「枠線の色」と初期状態の色が違うか調べる
-                If _CustomBorderColor <> Drawing.Color.FromArgb(CType(171, Integer), CType(173, Integer),
-                    CType(179, Integer)) Then
+                If _CustomBorderColor <> Color.FromArgb(171, 173, 179) Then
                     'Penオブジェクトの作成
                     Using p As New Pen(_CustomBorderColor)
                         'オブジェクトを描く
