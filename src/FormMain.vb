@@ -101,19 +101,19 @@ Public Class FormMain
       Loop
       sr.Close()
 
-      Dim Sttage As New List(Of String)
+      Dim Stage As New List(Of String)
       Dim ChallengeTime As New List(Of Integer)
       Dim Split As String()
       For Each str As String In sb
         Split = str.Split(","c)
-        Sttage.Add(Split(0))
+        Stage.Add(Split(0))
         ChallengeTime.Add(CInt(Split(1)))
       Next
-      For Each str As String In Sttage
+      For Each str As String In Stage
         ' Each line is read as "stage,count". The slot is the line's position in the file, not its
         ' stage field. The file must hold at most fifteen lines, each with a comma and an integer
         ' count.
-        Dim ix As Integer = Array.IndexOf(Sttage.ToArray, str)
+        Dim ix As Integer = Array.IndexOf(Stage.ToArray, str)
         ChallengeTimes(ix) = ChallengeTime(ix)
       Next
       Call ChallengeTimesMark()
@@ -185,16 +185,15 @@ Public Class FormMain
 
   ''' <summary>
   ''' Each stage shows one mark per try, up to 20, with a space after every fifth. At the cap the
-  ''' true count is appended, so 23 tries shows four groups of five marks and then "23". The loops
-  ''' run 0 to 14, which must match StageCount.
+  ''' true count is appended, so 23 tries shows four groups of five marks and then "23".
   ''' </summary>
   Private Sub ChallengeTimesMark()
     'ステージ開始に先立ち、チャレンジ回数を読み込む（表示）
-    For i As Integer = 0 To 14
+    For i As Integer = 0 To StageCount - 1
       LblChallengeCount(i).Text = ""
     Next
 
-    For i As Integer = 0 To 14
+    For i As Integer = 0 To StageCount - 1
       Dim ChTime As Integer = ChallengeTimes(i)
       'マークの最大を20とする
       If ChTime > 20 Then ChTime = 20
@@ -267,7 +266,7 @@ Public Class FormMain
 
   Private Sub 操作説明MTSMI_Click(sender As Object, e As EventArgs) Handles 操作説明MTSMI.Click
     ' The manual opens in whatever program is associated with PDF files.
-    Dim p As System.Diagnostics.Process = System.Diagnostics.Process.Start(Application.StartupPath & "\Parts\小学４年算数わり算の筆算操作説明書.pdf")
+    Process.Start(Application.StartupPath & "\Parts\小学４年算数わり算の筆算操作説明書.pdf")
   End Sub
 
   Private Sub バージョン情報ATSMI_Click(sender As Object, e As EventArgs) Handles バージョン情報ATSMI.Click
