@@ -116,8 +116,7 @@ Public Class FormStage
         BtnJudge.Enabled = False
         For Each c As Control In Me.Controls
             If TypeOf c Is LabelEx Then
-                Dim s As LabelEx = CType(c, LabelEx)
-                s.Text = ""
+                c.Text = ""
             End If
         Next
         QNmbr = 1
@@ -260,7 +259,7 @@ Public Class FormStage
         Next
 
         ' 除数の設定
-        Divisor.Size = New Size(48, 48)
+        Divisor.Size = New Size(LabelLength, LabelLength)
         ' The division bracket is drawn into the Divisor's image. An arc of a 30 x 40 ellipse,
         ' starting at 290° and sweeping 140°, shifted 15 px right, forms the curve between divisor
         ' and dividend.
@@ -619,8 +618,7 @@ Public Class FormStage
         ' Clears Divisor's text too. Its bracket is an image, so it stays.
         For Each c As Control In Me.Controls
             If TypeOf c Is LabelEx Then
-                Dim s As LabelEx = CType(c, LabelEx)
-                s.Text = ""
+                c.Text = ""
             End If
         Next
         LblProgress.Text = QNmbr.ToString & " 問目"
@@ -629,19 +627,17 @@ Public Class FormStage
                 ' For example, "72÷5" gives tens "7", ones "2" and divisor "5". The dividend must
                 ' have exactly two digits in this branch and three in the next.
                 Dim Expression() As String = Question(QNmbr - 1).Split("÷"c)
-                Dim a1 As String = Expression(0)
-                Dim b1 As String = Expression(1)
-                TensPlaceA.Text = a1.Substring(0, 1)
-                OnesPlaceA.Text = a1.Substring(1)
-                Divisor.Text = b1
+                Dim Dividend As String = Expression(0)
+                TensPlaceA.Text = Dividend.Substring(0, 1)
+                OnesPlaceA.Text = Dividend.Substring(1)
+                Divisor.Text = Expression(1)
             Case 6 To 15 ' 第６段階から第１５段階まで
                 Dim Expression() As String = Question(QNmbr - 1).Split("÷"c)
-                Dim a1 As String = Expression(0)
-                Dim b1 As String = Expression(1)
-                HundredsPlaceA.Text = a1.Substring(0, 1)
-                TensPlaceA.Text = a1.Substring(1, 1)
-                OnesPlaceA.Text = a1.Substring(2)
-                Divisor.Text = b1
+                Dim Dividend As String = Expression(0)
+                HundredsPlaceA.Text = Dividend.Substring(0, 1)
+                TensPlaceA.Text = Dividend.Substring(1, 1)
+                OnesPlaceA.Text = Dividend.Substring(2)
+                Divisor.Text = Expression(1)
         End Select
         ' A remainder of zero locks Amari and Remainder, so the child enters the quotient only.
         ' Judge strips the same "…0" before it compares.
