@@ -21,10 +21,10 @@ Public Class FormResult
         Dim totalCount As New List(Of Integer)
         For Each txt In txts
             ' Each line needs at least three comma-separated fields, the last two integers.
-            Dim encount As String() = txt.Split(","c)
-            problem.Add(encount(0))
-            OKCount.Add(CInt(encount(1)))
-            totalCount.Add(CInt(encount(2)))
+            Dim fields As String() = txt.Split(","c)
+            problem.Add(fields(0))
+            OKCount.Add(CInt(fields(1)))
+            totalCount.Add(CInt(fields(2)))
         Next
 
         ' Folds rows with the same problem number into the first one, summing both counts. The
@@ -79,13 +79,12 @@ Public Class FormResult
         Next
     End Sub
 
-    Private Sub fResult_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
+    Private Sub FormResult_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
         ' Marks the 50-point line at the bar's midpoint, 418 + 300 \ 2 = 568.
         Dim x1 As Integer = CPB1.Location.X + CPB1.Width \ 2
         Dim y1 As Integer = CPB1.Location.Y - 5
-        Dim x2 As Integer = x1
         Dim y2 As Integer = CPB15.Location.Y + CPB15.Height + 5
-        e.Graphics.DrawLine(Pens.DarkGray, x1, y1, x2, y2)
+        e.Graphics.DrawLine(Pens.DarkGray, x1, y1, x1, y2)
     End Sub
 
 End Class
