@@ -1,4 +1,4 @@
-''' <summary>Job 6: 成績のクリア asks FormConfirm, and clears the results only on はい.</summary>
+''' <summary>成績のクリア asks FormConfirm, and clears the results only on はい.</summary>
 <TestFixture>
 Public Class ClearResultsTests
 

@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>Job 8 and 7: ヘルプ → バージョン情報 and the manual that 操作説明 opens.</summary>
+''' <summary>ヘルプ → バージョン情報 and the manual that 操作説明 opens.</summary>
 <TestFixture>
 Public Class HelpMenuTests
 

@@ -1,4 +1,4 @@
-''' <summary>Job 1 and 9: the main window lists the stages, shows the try marks, and closes.</summary>
+''' <summary>The main window lists the stages, shows the try marks, and closes.</summary>
 <TestFixture>
 Public Class MainWindowTests
 

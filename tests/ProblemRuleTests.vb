@@ -1,5 +1,5 @@
 ''' <summary>
-''' Job 2: each stage's GetQues class draws five problems by the stage's own digit rules (the
+''' Each stage's GetQues class draws five problems by the stage's own digit rules (the
 ''' stage titles), with the answer written quotient…remainder.
 ''' </summary>
 <TestFixture>

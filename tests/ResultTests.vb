@@ -1,6 +1,6 @@
 Imports System.Drawing
 
-''' <summary>Job 5: 成績 → 今までの成績 sums each stage's rounds and shows score and bar.</summary>
+''' <summary>成績 → 今までの成績 sums each stage's rounds and shows score and bar.</summary>
 <TestFixture>
 Public Class ResultTests
 

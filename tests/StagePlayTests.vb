@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 2 to 4: a stage chosen in the main window opens its grid; problems are answered through the
+''' A stage chosen in the main window opens its grid; problems are answered through the
 ''' keypad and judged; after the fifth the round is scored and saved, and はい / いいえ decide what next.
 ''' </summary>
 <TestFixture>
